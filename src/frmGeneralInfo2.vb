@@ -681,11 +681,12 @@ Partial Friend Class frmGeneralInfo2
     End Sub
 
     ''' <summary>
-    ''' A close with gStatus still 0 ends the whole application. Any other value is reset here, so
-    ''' the next close is judged afresh.
+    ''' A close with gStatus still 0 ends the whole application, except the close that
+    ''' Application.Exit itself makes. Any other value is reset here, so the next close is judged
+    ''' afresh.
     ''' </summary>
     Private Sub frmGeneralInfo2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If gStatus = 0 Then
+        If gStatus = 0 And e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
         Else
             resetStatus()
