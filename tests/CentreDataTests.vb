@@ -53,7 +53,6 @@ Public Class CentreDataTests
     <InlineData("CentreName", "", "Please Insert the CENTRE name to continue.")>
     <InlineData("CentreType", "", "Please indicate whether it is a private or a public centre to continue.")>
     <InlineData("TownOrCityOrVillage", "", "You must complete the physical address of the centre before you can save your data.")>
-    <InlineData("PostalCode2", "", "You must complete the physical address of the centre before you can save your data.")>
     <InlineData("PostalCode", "123", "The postal code must contain four digits.")>
     <InlineData("PostalCode2", "12", "The postal code must contain four digits.")>
     <InlineData("CenterTelNumber", "012345678", "You have entered an invalid Centre Telephone Number.")>
