@@ -10,8 +10,8 @@ Partial Friend Class frmGeneralInfo2
         ' A yellow Save button is this form's only record of unsaved changes. Every edit handler
         ' sets it, and only a successful save or a reload sets it back to the default colour.
         If cmdSave.BackColor = Color.Yellow Then
-            ' Answering No here saves and then moves on, and Yes moves on without saving. Before
-            ' saving, only the centre name, centre type and physical town and code are checked.
+            ' Answering No here saves and moves on once the save succeeds, and Yes moves on without
+            ' saving. Before saving, only the name, type and physical town and code are checked.
             ' The postal code, phone and coordinate checks in cmdSave_Click are not run on this
             ' path.
             If MsgBox("You have NOT saved your data. Are you sure you want to exit without saving?", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.No Then
@@ -27,7 +27,7 @@ Partial Friend Class frmGeneralInfo2
                     Exit Sub
                 End If
 
-                saveGeneralInformation()
+                If Not saveGeneralInformation() Then Exit Sub
 
                 SaveLogData(g_user, g_usercode, "tbl_General_Information", gEmisnumber, Now)
 
@@ -194,6 +194,7 @@ Partial Friend Class frmGeneralInfo2
         ' the save here.
         If IsNumeric(Trim(longitude.Text)) Then
         Else
+            Me.Cursor = Cursors.Arrow
             MsgBox("The Longitude you have entered is not a valid number.", MsgBoxStyle.Critical)
             Exit Sub
 
@@ -202,6 +203,7 @@ Partial Friend Class frmGeneralInfo2
         ' Accepted values lie strictly between 15.999999 and 34.0. For example, 16.0 and 33.5
         ' pass, while 15.5 and 34.0 are rejected.
         If CDbl(longitude.Text) <= 15.999999 Or CDbl(longitude.Text) >= 34.0 Then
+            Me.Cursor = Cursors.Arrow
             MsgBox("Longitude value must be between 16 and 33", MsgBoxStyle.Critical)
             Exit Sub
 
@@ -209,6 +211,7 @@ Partial Friend Class frmGeneralInfo2
 
         If IsNumeric(Trim(latitude.Text)) Then
         Else
+            Me.Cursor = Cursors.Arrow
             MsgBox("The Latitude you have entered is not a valid number.", MsgBoxStyle.Critical)
             Exit Sub
 
@@ -217,6 +220,7 @@ Partial Friend Class frmGeneralInfo2
         ' Latitude must be negative, strictly between -35.000001 and -21.999999. For example,
         ' -35.0 and -22.0 pass, while -21.9 and a positive 25.7 are rejected.
         If CDbl(latitude.Text) <= -35.000001 Or CDbl(latitude.Text) >= -21.999999 Then
+            Me.Cursor = Cursors.Arrow
             MsgBox("Latitude value must be between -35 and -22", MsgBoxStyle.Critical)
             Exit Sub
 
@@ -224,10 +228,10 @@ Partial Friend Class frmGeneralInfo2
 
 
         ' saveGeneralInformation restores the cursor and clears the yellow flag only when its
-        ' statement succeeds.
-        saveGeneralInformation()
-
-        SaveLogData(g_user, g_usercode, "tbl_General_Information", gEmisnumber, Now)
+        ' statement succeeds, and says whether it did: only a successful save is logged.
+        If saveGeneralInformation() Then
+            SaveLogData(g_user, g_usercode, "tbl_General_Information", gEmisnumber, Now)
+        End If
 
 
         Me.Cursor = Cursors.Arrow
@@ -242,7 +246,7 @@ Partial Friend Class frmGeneralInfo2
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub saveGeneralInformation()
+    Private Function saveGeneralInformation() As Boolean
 
         ' The codes 1 to 9 follow the order of the Province list items, and getGeneralInformation
         ' maps them back the same way. Both maps must change together. If the text matches no
@@ -301,7 +305,7 @@ Partial Friend Class frmGeneralInfo2
                 ' Returning here skips the reset at the end, so the Save button stays yellow and
                 ' the data still counts as unsaved.
                 MsgBox("The Centre was not successfully saved.")
-                Exit Sub
+                Return False
             End Try
         Else
             ' This needs to be an update.
@@ -310,15 +314,16 @@ Partial Friend Class frmGeneralInfo2
                 DataAccess.ExecuteNonResultQuery(sql)
             Catch ex As Exception
                 MsgBox("The Centre was not successfully saved.")
-                Exit Sub
+                Return False
             End Try
         End If
 
         ' These resets run only after the INSERT or UPDATE has succeeded.
         cmdSave.BackColor = System.Windows.Forms.Control.DefaultBackColor
         Me.Cursor = Cursors.Arrow
+        Return True
 
-    End Sub
+    End Function
 
     Private Sub frmGeneralInfo2_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
         ' Records this form as the active form in the ArtinSoft activation helper whenever it is

@@ -74,6 +74,7 @@ Public Class CentreDataTests
         Assert.Equal(0, Rows("tbl_General_Information").Rows.Count)
         Assert.Equal(0, Rows("tbl_LogData").Rows.Count)
         Assert.Equal(Color.Yellow, form.cmdSave.BackColor)
+        Assert.NotEqual(Cursors.WaitCursor, form.Cursor)
     End Sub
 
     <Fact>
@@ -86,6 +87,7 @@ Public Class CentreDataTests
 
         Assert.Equal({"The Centre was not successfully saved."}, Messages)
         Assert.Equal(0, Rows("tbl_General_Information").Rows.Count)
+        Assert.Equal(0, Rows("tbl_LogData").Rows.Count)
         Assert.Equal(Color.Yellow, form.cmdSave.BackColor)
     End Sub
 

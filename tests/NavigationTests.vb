@@ -28,6 +28,21 @@ Public Class NavigationTests
     End Sub
 
     <Fact>
+    Public Sub NextPageStaysWhenTheSaveFailsOnNo()
+        DataAccess.ExecuteNonResultQuery("ALTER TABLE tbl_General_Information RENAME COLUMN Latitude TO Lat")
+        Dim form As frmGeneralInfo2 = ShowGeneralInfo()
+        FillRequired(form)
+        Answer("No")
+
+        form.cmdNext.PerformClick()
+
+        Assert.Equal("The Centre was not successfully saved.", Messages.Last())
+        Assert.Equal(0, Rows("tbl_LogData").Rows.Count)
+        Assert.Null(OpenForm(Of frmGeneralInfo)())
+        Assert.Equal("St Mary's", form.CentreName.Text)
+    End Sub
+
+    <Fact>
     Public Sub NextPageWithoutACentreNameStaysOnNo()
         Dim form As frmGeneralInfo2 = ShowGeneralInfo()
         form.Email.Text = "centre@example.org"
