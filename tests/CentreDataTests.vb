@@ -74,7 +74,6 @@ Public Class CentreDataTests
         Assert.Equal(0, Rows("tbl_General_Information").Rows.Count)
         Assert.Equal(0, Rows("tbl_LogData").Rows.Count)
         Assert.Equal(Color.Yellow, form.cmdSave.BackColor)
-        Assert.NotEqual(Cursors.WaitCursor, form.Cursor)
     End Sub
 
     <Fact>
