@@ -138,8 +138,7 @@ Partial Friend Class frmGeneralInfo2
         ' must also pass isTelNumber. The boxes accept at most 10 characters.
         If CenterTelNumber.Text <> "" Then
             If IsNumeric(Trim(CenterTelNumber.Text)) Then
-                Dim s As String = Trim(CenterTelNumber.Text)
-                If isTelNumber(s) = True Then
+                If isTelNumber(Trim(CenterTelNumber.Text)) = True Then
 
                 Else
                     Me.Cursor = Cursors.Arrow
@@ -155,8 +154,7 @@ Partial Friend Class frmGeneralInfo2
 
         If CentreFaxNumber.Text <> "" Then
             If IsNumeric(Trim(CentreFaxNumber.Text)) Then
-                Dim s As String = Trim(CentreFaxNumber.Text)
-                If isTelNumber(s) = True Then
+                If isTelNumber(Trim(CentreFaxNumber.Text)) = True Then
 
                 Else
                     Me.Cursor = Cursors.Arrow
@@ -173,8 +171,7 @@ Partial Friend Class frmGeneralInfo2
         If ManTelNumber.Text <> "" Then
 
             If IsNumeric(Trim(ManTelNumber.Text)) Then
-                Dim s As String = Trim(ManTelNumber.Text)
-                If isTelNumber(s) = True Then
+                If isTelNumber(Trim(ManTelNumber.Text)) = True Then
 
                 Else
                     Me.Cursor = Cursors.Arrow
@@ -252,8 +249,7 @@ Partial Friend Class frmGeneralInfo2
         ' maps them back the same way. Both maps must change together. If the text matches no
         ' case, for example when no province is chosen, gProvCD keeps whatever value it already
         ' had.
-        Dim provShort As String = Province.Text
-        Select Case provShort
+        Select Case Province.Text
             Case "Western Cape"
                 gProvCD = 1
             Case "Eastern Cape"
@@ -292,13 +288,13 @@ Partial Friend Class frmGeneralInfo2
         Dim sql As String = ""
 
 
-        If CInt(dt.Rows.Count) = 0 Then
+        If dt.Rows.Count = 0 Then
             ' The column list and the VALUES list must stay in the same order. TownOrCityOrVillage
             ' is written to both Physical_City and Physical_Town, and TownOrCity to both
             ' Postal_Town and Postal_City. Longitude and latitude are written as quoted text,
             ' exactly as typed.
             sql = "Insert INTO tbl_General_Information(Updated, NatEmis, ProvinceCD, Centres_Name, Region, District, Physical_StreetNo, Physical_Street, Physical_City, Physical_Code, Postal_Box, Postal_Town, Postal_Code, Telephone_Number,TeleFax_Number,  Telephone_ManNumber, Email, CellPhone, Postal_Bag, post_office, physical_building, CentreType, Municipality, Physical_Town, Postal_City, Longitude, Latitude) " & _
-                  "VALUES('" & gYear & "', " & CInt(gEmisnumber) & ", " & CInt(gProvCD) & ", '" & SqlText(CentreName.Text) & "', '" & SqlText(EducationRegion.Text) & "', '" & SqlText(EducationDistrict.Text) & "', '" & SqlText(StreetNumber.Text) & "', '" & SqlText(StreetName.Text) & "', '" & SqlText(TownOrCityOrVillage.Text) & "', '" & SqlText(PostalCode2.Text) & "', '" & SqlText(POBox.Text) & "', '" & SqlText(TownOrCity.Text) & "', '" & SqlText(PostalCode.Text) & "', '" & SqlText(CenterTelNumber.Text) & "', '" & SqlText(CentreFaxNumber.Text) & "', '" & SqlText(ManTelNumber.Text) & "', '" & SqlText(Email.Text) & "', '" & SqlText(ManCellNumber.Text) & "', '" & SqlText(PrivateBag.Text) & "', '" & SqlText(PostOffice.Text) & "', '" & SqlText(Building.Text) & "', " & centreTypeInteger & ", '" & SqlText(LocalMunicipality.Text) & "', '" & SqlText(TownOrCityOrVillage.Text) & "', '" & SqlText(TownOrCity.Text) & "', '" & SqlText(longitude.Text) & "', '" & SqlText(latitude.Text) & "')"
+                  "VALUES('" & gYear & "', " & CInt(gEmisnumber) & ", " & gProvCD & ", '" & SqlText(CentreName.Text) & "', '" & SqlText(EducationRegion.Text) & "', '" & SqlText(EducationDistrict.Text) & "', '" & SqlText(StreetNumber.Text) & "', '" & SqlText(StreetName.Text) & "', '" & SqlText(TownOrCityOrVillage.Text) & "', '" & SqlText(PostalCode2.Text) & "', '" & SqlText(POBox.Text) & "', '" & SqlText(TownOrCity.Text) & "', '" & SqlText(PostalCode.Text) & "', '" & SqlText(CenterTelNumber.Text) & "', '" & SqlText(CentreFaxNumber.Text) & "', '" & SqlText(ManTelNumber.Text) & "', '" & SqlText(Email.Text) & "', '" & SqlText(ManCellNumber.Text) & "', '" & SqlText(PrivateBag.Text) & "', '" & SqlText(PostOffice.Text) & "', '" & SqlText(Building.Text) & "', " & centreTypeInteger & ", '" & SqlText(LocalMunicipality.Text) & "', '" & SqlText(TownOrCityOrVillage.Text) & "', '" & SqlText(TownOrCity.Text) & "', '" & SqlText(longitude.Text) & "', '" & SqlText(latitude.Text) & "')"
             Try
                 DataAccess.ExecuteNonResultQuery(sql)
             Catch ex As Exception
@@ -309,7 +305,7 @@ Partial Friend Class frmGeneralInfo2
             End Try
         Else
             ' This needs to be an update.
-            sql = "UPDATE tbl_General_Information SET Updated = '" & gYear & "', ProvinceCD = " & CInt(gProvCD) & ", Centres_Name = '" & SqlText(CentreName.Text) & "', Region = '" & SqlText(EducationRegion.Text) & "', District = '" & SqlText(EducationDistrict.Text) & "', Physical_StreetNo = '" & SqlText(StreetNumber.Text) & "', Physical_Street = '" & SqlText(StreetName.Text) & "', Physical_City = '" & SqlText(TownOrCityOrVillage.Text) & "', Physical_Code = '" & SqlText(PostalCode2.Text) & "', Postal_Box = '" & SqlText(POBox.Text) & "', Postal_Town = '" & SqlText(TownOrCity.Text) & "', Postal_Code = '" & SqlText(PostalCode.Text) & "', Telephone_Number = '" & SqlText(CenterTelNumber.Text) & "', TeleFax_Number = '" & SqlText(CentreFaxNumber.Text) & "', Telephone_ManNumber = '" & SqlText(ManTelNumber.Text) & "', Email = '" & SqlText(Email.Text) & "', CellPhone = '" & SqlText(ManCellNumber.Text) & "', Postal_Bag = '" & SqlText(PrivateBag.Text) & "', post_office = '" & SqlText(PostOffice.Text) & "', physical_building = '" & SqlText(Building.Text) & "', CentreType = " & centreTypeInteger & ", Municipality = '" & SqlText(LocalMunicipality.Text) & "', Physical_Town = '" & SqlText(TownOrCityOrVillage.Text) & "', Postal_City = '" & SqlText(TownOrCity.Text) & "', Longitude = '" & SqlText(longitude.Text) & "', Latitude = '" & SqlText(latitude.Text) & "' WHERE Natemis = " & CInt(gEmisnumber)
+            sql = "UPDATE tbl_General_Information SET Updated = '" & gYear & "', ProvinceCD = " & gProvCD & ", Centres_Name = '" & SqlText(CentreName.Text) & "', Region = '" & SqlText(EducationRegion.Text) & "', District = '" & SqlText(EducationDistrict.Text) & "', Physical_StreetNo = '" & SqlText(StreetNumber.Text) & "', Physical_Street = '" & SqlText(StreetName.Text) & "', Physical_City = '" & SqlText(TownOrCityOrVillage.Text) & "', Physical_Code = '" & SqlText(PostalCode2.Text) & "', Postal_Box = '" & SqlText(POBox.Text) & "', Postal_Town = '" & SqlText(TownOrCity.Text) & "', Postal_Code = '" & SqlText(PostalCode.Text) & "', Telephone_Number = '" & SqlText(CenterTelNumber.Text) & "', TeleFax_Number = '" & SqlText(CentreFaxNumber.Text) & "', Telephone_ManNumber = '" & SqlText(ManTelNumber.Text) & "', Email = '" & SqlText(Email.Text) & "', CellPhone = '" & SqlText(ManCellNumber.Text) & "', Postal_Bag = '" & SqlText(PrivateBag.Text) & "', post_office = '" & SqlText(PostOffice.Text) & "', physical_building = '" & SqlText(Building.Text) & "', CentreType = " & centreTypeInteger & ", Municipality = '" & SqlText(LocalMunicipality.Text) & "', Physical_Town = '" & SqlText(TownOrCityOrVillage.Text) & "', Postal_City = '" & SqlText(TownOrCity.Text) & "', Longitude = '" & SqlText(longitude.Text) & "', Latitude = '" & SqlText(latitude.Text) & "' WHERE Natemis = " & CInt(gEmisnumber)
             Try
                 DataAccess.ExecuteNonResultQuery(sql)
             Catch ex As Exception
